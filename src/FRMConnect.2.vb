@@ -128,6 +128,7 @@ Partial Public Class FRMConnect
     End Sub
 
     Public Shared Function GetInterfaceData(ByRef pis As PCG_INTERFACE_STRUCT) As Integer
+        Return AltPcgiLibrary.GetInterfaceData(pis)
     End Function
 
     Private Sub SerialScanA_Click(sender As Object, e As EventArgs) Handles SerialScanA.Click

@@ -433,7 +433,20 @@ Partial Public Class FRMConnect
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-
+        Try
+            ' Lists the selected unit database's tables in one message box.
+            Dim TableNames As String = ""
+            DsConnectionTempCurrentA.Open()
+            Dim Tables As DataTable = DsConnectionTempCurrentA.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
+            DsConnectionTempCurrentA.Close()
+            For Each Table As DataRow In Tables.Rows
+                TableNames = TableNames & Microsoft.VisualBasic.vbCrLf & Convert.ToString(Table("TABLE_NAME"))
+            Next
+            XtraMessageBox.Show("The database " & Mid(CurrentTempScanA, 2) & " holds the tables:" & TableNames, "Tables", MessageBoxButtons.OK)
+        Catch ex As Exception
+            XtraMessageBox.Show("SimpleButton1_Click" & Microsoft.VisualBasic.vbCrLf & ex.Message)
+            DsConnectionTempCurrentA.Close()
+        End Try
     End Sub
 
     Private Sub TimerStartA_Tick(sender As Object, e As EventArgs) Handles TimerStartA.Tick
@@ -467,6 +480,35 @@ Partial Public Class FRMConnect
 
     Private Sub SimpleButton5_Click_1(sender As Object, e As EventArgs) Handles SimpleButton5.Click
         Call RemoveTableA("draranixpow")
+    End Sub
+
+    ''' <summary>
+    ''' Copies the table named by Code (his, pow) into a new table named Table in the selected unit's
+    ''' database. A copy that is already there is reported as a failure.
+    ''' </summary>
+    Private Sub SaveTableA(ByVal Table As String, ByVal Code As String)
+        RunTableCommandA("SaveTableA", "SELECT * INTO " & Table & " FROM " & Code, "The table " & Code & " was copied to " & Table, "Table Copied")
+    End Sub
+
+    ''' <summary>
+    ''' Removes a table from the selected unit's database. A table that is not there is reported as a
+    ''' failure.
+    ''' </summary>
+    Private Sub RemoveTableA(ByVal Table As String)
+        RunTableCommandA("RemoveTableA", "DROP TABLE " & Table, "The table " & Table & " was removed", "Table Removed")
+    End Sub
+
+    Private Sub RunTableCommandA(ByVal Source As String, ByVal CommandText As String, ByVal Done As String, ByVal Caption As String)
+        Try
+            Dim TableCommand As New OleDb.OleDbCommand(CommandText, DsConnectionTempCurrentA)
+            DsConnectionTempCurrentA.Open()
+            TableCommand.ExecuteNonQuery()
+            DsConnectionTempCurrentA.Close()
+            XtraMessageBox.Show(Done & " in the database " & Mid(CurrentTempScanA, 2) & ".", Caption, MessageBoxButtons.OK)
+        Catch ex As Exception
+            XtraMessageBox.Show(Source & Microsoft.VisualBasic.vbCrLf & ex.Message)
+            DsConnectionTempCurrentA.Close()
+        End Try
     End Sub
 
 
