@@ -194,7 +194,7 @@ Namespace Global.DevExpress.XtraEditors
 
         Protected Overrides Sub OnValueChanged(e As EventArgs)
             MyBase.OnValueChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
+            If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, e)
         End Sub
     End Class
 
@@ -220,7 +220,7 @@ Namespace Global.DevExpress.XtraEditors
                 PickedColor = value
                 MyBase.Text = Converter.ConvertToString(value)
                 BackColor = If(value.IsEmpty, SystemColors.Control, value)
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -323,9 +323,14 @@ Namespace Global.DevExpress.XtraEditors.Repository
         DisplayText
     End Enum
 
-    ''' <summary>The settings an editor keeps in its Properties; the designer's values are kept.</summary>
+    ''' <summary>
+    ''' The settings an editor keeps in its Properties; the designer's values are kept. Between
+    ''' BeginInit and EndInit the editor raises no EditValueChanged.
+    ''' </summary>
     Public Class RepositoryItem
         Implements ISupportInitialize
+
+        Friend IsLoading As Boolean
 
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property Buttons As New List(Of EditorButton)
@@ -342,9 +347,11 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Public Property ZoomAccelerationFactor As Double
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            IsLoading = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            IsLoading = False
         End Sub
     End Class
 
