@@ -23,7 +23,7 @@ Partial Class FRMmdi
         '
         'FRMmdi
         '
-        Me.ClientSize = New System.Drawing.Size(1400, 620)
+        Me.ClientSize = New System.Drawing.Size(1600, 700)
         Me.Controls.Add(Me.TextInA)
         Me.IsMdiContainer = True
         Me.Name = "FRMmdi"

@@ -61,11 +61,14 @@ Public Class UnitListTests
 
     <Fact>
     Public Sub Delete_RemovesTheFocusedUnitAndItsFiles()
-        Using Run As New ProgramRun(Sub(Prepared) Prepared.AddUnitSeven())
+        Using Run As New ProgramRun()
+            Run.Connect.TextTempScanNameA.Text = "Cold Room"
+            Run.Connect.TextTempScanIDA.Text = "42"
+            Run.Connect.AddTempScanA.PerformClick()
             Run.Connect.GridView1.FocusedRowHandle = 1
             Run.Connect.DeletTempScanA.PerformClick()
-            Assert.Equal(0L, Run.Scalar("TempScan.accdb", "SELECT COUNT(*) FROM TempScanNames WHERE ID = 7"))
-            Assert.Empty(UnitFiles(Run, "7"))
+            Assert.Equal(0L, Run.Scalar("TempScan.accdb", "SELECT COUNT(*) FROM TempScanNames WHERE ID = 42"))
+            Assert.Empty(UnitFiles(Run, "42"))
             Assert.True(File.Exists(Path.Combine(Run.Folder, "t-1.accdb")))
             Assert.Equal(1, Run.Connect.GridConnectA.Rows.Count)
             Assert.Equal(1, MaxRowsTempScanNamesA)

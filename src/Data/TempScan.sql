@@ -13,9 +13,10 @@ INSERT INTO GenInfo (GenInfoKey, Info1, Info2, Info3, Info4, Info5, Info6, Info7
     VALUES (2, 'Yellow', '0', '0', '6', '3', '0', '2', '0', '/dev/ttyS0', '9600', '8', '1', 'None', 'None');
 INSERT INTO GenInfo (GenInfoKey) VALUES (3), (4), (5), (6), (7), (8), (9);
 INSERT INTO GenInfo (GenInfoKey, Info1) VALUES (10, '10');
--- Column 1 the ID, 2 the name, 3 to 8 the indexes of the A combos (port, baud rate, data bits, stop bits,
--- parity, flow control), 9 to 14 their texts; 15 to 24 spare.
-CREATE TABLE TempScanNames (TempScanKey INTEGER PRIMARY KEY, ID INTEGER, TempScanName TEXT, PortIndex1 INTEGER, PortIndex2 INTEGER, PortIndex3 INTEGER, PortIndex4 INTEGER, PortIndex5 INTEGER, PortIndex6 INTEGER, PortText1 TEXT, PortText2 TEXT, PortText3 TEXT, PortText4 TEXT, PortText5 TEXT, PortText6 TEXT, Spare15 TEXT, Spare16 TEXT, Spare17 TEXT, Spare18 TEXT, Spare19 TEXT, Spare20 TEXT, Spare21 TEXT, Spare22 TEXT, Spare23 TEXT, Spare24 TEXT);
+-- Column 0 a key number, 1 the ID (the primary key: Add keeps the IDs unique), 2 the name, 3 to 8
+-- the indexes of the A combos (port, baud rate, data bits, stop bits, parity, flow control), 9 to 14
+-- their texts; 15 to 24 spare.
+CREATE TABLE TempScanNames (TempScanKey INTEGER, ID INTEGER PRIMARY KEY, TempScanName TEXT, PortIndex1 INTEGER, PortIndex2 INTEGER, PortIndex3 INTEGER, PortIndex4 INTEGER, PortIndex5 INTEGER, PortIndex6 INTEGER, PortText1 TEXT, PortText2 TEXT, PortText3 TEXT, PortText4 TEXT, PortText5 TEXT, PortText6 TEXT, Spare15 TEXT, Spare16 TEXT, Spare17 TEXT, Spare18 TEXT, Spare19 TEXT, Spare20 TEXT, Spare21 TEXT, Spare22 TEXT, Spare23 TEXT, Spare24 TEXT);
 INSERT INTO TempScanNames (TempScanKey, ID, TempScanName, PortIndex1, PortIndex2, PortIndex3, PortIndex4, PortIndex5, PortIndex6,
     PortText1, PortText2, PortText3, PortText4, PortText5, PortText6)
     VALUES (1, 1, 'TempScan 1', 0, 6, 3, 0, 2, 0, '/dev/ttyS0', '9600', '8', '1', 'None', 'None');
