@@ -487,7 +487,7 @@ Partial Public Class FRMConnect
     ''' database. A copy that is already there is reported as a failure.
     ''' </summary>
     Private Sub SaveTableA(ByVal Table As String, ByVal Code As String)
-        RunTableCommandA("SaveTableA", "SELECT * INTO " & Table & " FROM " & Code, "The table " & Code & " was copied to " & Table, "Table Copied")
+        RunTableCommandA("SaveTableA", "SELECT * INTO " & Table & " FROM " & Code, "The table " & Code & " was copied to " & Table & " in", "Table Copied")
     End Sub
 
     ''' <summary>
@@ -495,7 +495,7 @@ Partial Public Class FRMConnect
     ''' failure.
     ''' </summary>
     Private Sub RemoveTableA(ByVal Table As String)
-        RunTableCommandA("RemoveTableA", "DROP TABLE " & Table, "The table " & Table & " was removed", "Table Removed")
+        RunTableCommandA("RemoveTableA", "DROP TABLE " & Table, "The table " & Table & " was removed from", "Table Removed")
     End Sub
 
     Private Sub RunTableCommandA(ByVal Source As String, ByVal CommandText As String, ByVal Done As String, ByVal Caption As String)
@@ -504,7 +504,7 @@ Partial Public Class FRMConnect
             DsConnectionTempCurrentA.Open()
             TableCommand.ExecuteNonQuery()
             DsConnectionTempCurrentA.Close()
-            XtraMessageBox.Show(Done & " in the database " & Mid(CurrentTempScanA, 2) & ".", Caption, MessageBoxButtons.OK)
+            XtraMessageBox.Show(Done & " the database " & Mid(CurrentTempScanA, 2) & ".", Caption, MessageBoxButtons.OK)
         Catch ex As Exception
             XtraMessageBox.Show(Source & Microsoft.VisualBasic.vbCrLf & ex.Message)
             DsConnectionTempCurrentA.Close()

@@ -73,8 +73,8 @@ Public Class DatabaseUtilityTests
             Run.Boxes.Clear()
             Run.Connect.SimpleButton4.PerformClick()
             Run.Connect.SimpleButton5.PerformClick()
-            Assert.Equal({"Table Removed: The table draranixhis was removed in the database t-1.accdb.",
-                          "Table Removed: The table draranixpow was removed in the database t-1.accdb."}, Run.Boxes)
+            Assert.Equal({"Table Removed: The table draranixhis was removed from the database t-1.accdb.",
+                          "Table Removed: The table draranixpow was removed from the database t-1.accdb."}, Run.Boxes)
             Assert.Equal(0L, Run.Scalar("t-1.accdb", "SELECT COUNT(*) FROM sqlite_master WHERE name LIKE 'draranix%'"))
             Run.Connect.SimpleButton5.PerformClick()
             Assert.StartsWith(": RemoveTableA" & vbCrLf, Run.Boxes.Last())
