@@ -7,6 +7,13 @@ Public Class UnitListTests
         Return {"t-" & id & ".accdb"}.Concat(Enumerable.Range(0, 10).Select(Function(History) "s" & History & "-" & id & ".slf")).Where(Function(Name) File.Exists(Path.Combine(run.Folder, Name)))
     End Function
 
+    ''' <summary>Adds unit 42, Cold Room, as a user does, answering the confirmation with Run.Answer.</summary>
+    Private Shared Sub AddColdRoom(run As ProgramRun)
+        run.Connect.TextTempScanNameA.Text = "Cold Room"
+        run.Connect.TextTempScanIDA.Text = "42"
+        run.Connect.AddTempScanA.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub SelectUnit_SavesTheChoiceSetsPortAAndLoadsItsDatabase()
         Using Run As New ProgramRun(Sub(Prepared) Prepared.AddUnitSeven())
@@ -28,9 +35,7 @@ Public Class UnitListTests
     <Fact>
     Public Sub Add_CopiesTheTemplatesAndSavesTheNewUnit()
         Using Run As New ProgramRun()
-            Run.Connect.TextTempScanNameA.Text = "Cold Room"
-            Run.Connect.TextTempScanIDA.Text = "42"
-            Run.Connect.AddTempScanA.PerformClick()
+            AddColdRoom(Run)
             Assert.Equal(11, UnitFiles(Run, "42").Count())
             Assert.Equal("Cold Room|0|6|3|0|2|0|/dev/ttyS0|9600|8|1|None|None", Run.Scalar("TempScan.accdb", "SELECT TempScanName || '|' || PortIndex1 || '|' || PortIndex2 || '|' || PortIndex3 || '|' || PortIndex4 || '|' || PortIndex5 || '|' || PortIndex6 || '|' || PortText1 || '|' || PortText2 || '|' || PortText3 || '|' || PortText4 || '|' || PortText5 || '|' || PortText6 FROM TempScanNames WHERE ID = 42"))
             Assert.Equal(2, Run.Connect.GridConnectA.Rows.Count)
@@ -62,9 +67,7 @@ Public Class UnitListTests
     <Fact>
     Public Sub Delete_RemovesTheFocusedUnitAndItsFiles()
         Using Run As New ProgramRun()
-            Run.Connect.TextTempScanNameA.Text = "Cold Room"
-            Run.Connect.TextTempScanIDA.Text = "42"
-            Run.Connect.AddTempScanA.PerformClick()
+            AddColdRoom(Run)
             Run.Connect.GridView1.FocusedRowHandle = 1
             Run.Connect.DeletTempScanA.PerformClick()
             Assert.Equal(0L, Run.Scalar("TempScan.accdb", "SELECT COUNT(*) FROM TempScanNames WHERE ID = 42"))
@@ -81,9 +84,7 @@ Public Class UnitListTests
             Run.Connect.DeletTempScanA.PerformClick()
             Assert.StartsWith("Can not delete: ", Run.Boxes.Last())
             Assert.Equal(1L, Run.Scalar("TempScan.accdb", "SELECT COUNT(*) FROM TempScanNames"))
-            Run.Connect.TextTempScanNameA.Text = "Cold Room"
-            Run.Connect.TextTempScanIDA.Text = "42"
-            Run.Connect.AddTempScanA.PerformClick()
+            AddColdRoom(Run)
             Run.Answer = DialogResult.No
             Run.Connect.DeletTempScanA.PerformClick()
             Assert.Equal(2L, Run.Scalar("TempScan.accdb", "SELECT COUNT(*) FROM TempScanNames"))
