@@ -25,7 +25,7 @@ Public Class FRMmdi
             SPA = New EventSerialPort
             SPP = New EventSerialPort
             SerialPortsA = SerialPort.GetPortNames()
-            SerialPortsP = SerialPort.GetPortNames()
+            SerialPortsP = SerialPortsA
             FRMConnect.SerialPortCombo1A.Properties.Items.AddRange(SerialPortsA)
             FRMConnect.SerialPortCombo1P.Properties.Items.AddRange(SerialPortsP)
 
