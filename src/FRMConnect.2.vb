@@ -254,7 +254,7 @@ Partial Public Class FRMConnect
             DsGenInfoA.Tables("GenInfo").Rows(1)(i) = index
             DsGenInfoA.Tables("GenInfo").Rows(1)(i + 10) = port
             DaGenInfoA.Update(DsGenInfoA, "GenInfo")
-            FRMmdi.SetSerialPortA()
+            FRMmdi.SetSerialPortP()
 
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show("FRMConnect.SerialPortCombo1P_SelectedIndexChanged_1" & vbCrLf & ex.Message)

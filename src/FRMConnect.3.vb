@@ -326,8 +326,9 @@ Partial Public Class FRMConnect
             FRMmdi.TextInA.Text += Chr(I)
             FRMmdi.SearchTextA()
         Catch ex As Exception
-            ' A failure while handling input closes the port and resets the display the same way
-            ' as the disconnect handler.
+            ' A failure while handling input stops the timeout timer, closes the port and resets the
+            ' display and the connected flag the same way as the disconnect handler.
+            TimerConnectTimeOutA.Enabled = False
             SPA.Close()
             ConnectTempScanA.Image = My.Resources.computer_network_red
             DisConnectTempScanA.Image = My.Resources.computer_network_red
@@ -341,6 +342,7 @@ Partial Public Class FRMConnect
             LineShapeA.BorderColor = Color.Red
             ConnectStatusA.Text = "Not Connected"
             ConnectStatusA.Left = 80
+            TempScanConA = False
             XtraMessageBox.Show("txt_outA" & vbCrLf & ex.Message)
         End Try
     End Sub

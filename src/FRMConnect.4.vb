@@ -514,8 +514,8 @@ Partial Public Class FRMConnect
 
     Private Sub StatusUpdateA_EditValueChanged(sender As Object, e As EventArgs) Handles StatusUpdateA.EditValueChanged
         ' With Resume Next each failing statement is skipped and the next still runs. If the save
-        ' fails, StatusDelay and the in-memory row still hold the new value, and no message is
-        ' shown.
+        ' fails, StatusDelay and the in-memory row still hold the new value, and the failure is
+        ' shown at the end.
         On Error Resume Next
         ' SpinEdit.Value is Decimal, and Convert.ToInt32 rounds it to the nearest even whole
         ' number. For example, 2.5 gives 2 and 3.5 gives 4.
@@ -523,6 +523,7 @@ Partial Public Class FRMConnect
         ' GenInfo row 10, column 1 keeps the status delay for the next load.
         DsGenInfoA.Tables("GenInfo").Rows(10).Item(1) = StatusUpdateA.Value
         DaGenInfoA.Update(DsGenInfoA, "GenInfo")
+        If Err.Number <> 0 Then XtraMessageBox.Show("FRMConnect.StatusUpdateA_EditValueChanged" & vbCrLf & Err.Description)
     End Sub
 
 End Class

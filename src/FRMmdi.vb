@@ -64,33 +64,12 @@ Public Class FRMmdi
 
     ''' <summary>
     ''' Sets port A from the focused unit's row of TempScanNames, whose columns 9 to 14 hold the texts
-    ''' of the six A combos (port, baud rate, data bits, stop bits, parity, flow control) and columns 3
-    ''' to 8 their indexes, and shows the indexes in the combos without their handlers writing them back.
+    ''' of the six A combos and columns 3 to 8 their indexes, and shows the indexes in the combos
+    ''' without their handlers writing them back.
     ''' </summary>
     Public Sub SetSerialPortA()
         Dim Unit As DataRow = DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing)
-        SPA.PortName = Unit(9)
-        SPA.BaudRate = Unit(10)
-        SPA.DataBits = Unit(11)
-        Select Case Unit(12)
-            Case "1"
-                SPA.StopBits = StopBits.One
-            Case "1.5"
-                SPA.StopBits = StopBits.OnePointFive
-            Case "2"
-                SPA.StopBits = StopBits.Two
-        End Select
-        SPA.Parity = [Enum].Parse(GetType(Parity), Unit(13))
-        Select Case Unit(14)
-            Case "None"
-                SPA.Handshake = Handshake.None
-            Case "Xon / Xoff"
-                SPA.Handshake = Handshake.XOnXOff
-            Case "RTS"
-                SPA.Handshake = Handshake.RequestToSend
-            Case "Xon / RTS"
-                SPA.Handshake = Handshake.RequestToSendXOnXOff
-        End Select
+        SetSerialPort(SPA, Unit, 9)
 
         Dim Loading As Boolean = DoingLoad
         DoingLoad = True
@@ -101,6 +80,40 @@ Public Class FRMmdi
         FRMConnect.SerialPortCombo5A.SelectedIndex = Unit(7)
         FRMConnect.SerialPortCombo6A.SelectedIndex = Unit(8)
         DoingLoad = Loading
+    End Sub
+
+    ''' <summary>Sets port P from GenInfo row 1, whose columns 11 to 16 hold the texts of the six P combos.</summary>
+    Public Sub SetSerialPortP()
+        SetSerialPort(SPP, DsGenInfoA.Tables("GenInfo").Rows(1), 11)
+    End Sub
+
+    ''' <summary>
+    ''' Sets a port from the texts of the six combos (port, baud rate, data bits, stop bits, parity,
+    ''' flow control), which stand in the row from column First on.
+    ''' </summary>
+    Private Sub SetSerialPort(Port As EventSerialPort, Row As DataRow, First As Integer)
+        Port.PortName = Row(First)
+        Port.BaudRate = Row(First + 1)
+        Port.DataBits = Row(First + 2)
+        Select Case Row(First + 3)
+            Case "1"
+                Port.StopBits = StopBits.One
+            Case "1.5"
+                Port.StopBits = StopBits.OnePointFive
+            Case "2"
+                Port.StopBits = StopBits.Two
+        End Select
+        Port.Parity = [Enum].Parse(GetType(Parity), Row(First + 4))
+        Select Case Row(First + 5)
+            Case "None"
+                Port.Handshake = Handshake.None
+            Case "Xon / Xoff"
+                Port.Handshake = Handshake.XOnXOff
+            Case "RTS"
+                Port.Handshake = Handshake.RequestToSend
+            Case "Xon / RTS"
+                Port.Handshake = Handshake.RequestToSendXOnXOff
+        End Select
     End Sub
 
     ''' <summary>

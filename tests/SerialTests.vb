@@ -54,10 +54,12 @@ Public Class SerialTests
     End Sub
 
     <Fact>
-    Public Sub PSerialSettings_AreSavedToGenInfoRowOne()
+    Public Sub PSerialSettings_AreSavedToGenInfoRowOneAndSetPortP()
         Using Run As New ProgramRun()
             Run.Connect.SerialPortCombo3P.SelectedIndex = 2
             Assert.Equal("2|7", Run.Scalar("TempScan.accdb", "SELECT Info3 || '|' || Info13 FROM GenInfo WHERE GenInfoKey = 1"))
+            Assert.Equal(7, SPP.DataBits)
+            Assert.Equal(8, SPA.DataBits)
         End Using
     End Sub
 
