@@ -221,7 +221,7 @@ Partial Public Class FRMConnect
             TextTempScanIDSentA.Text = ""
             ConnectStatusA.Text = "Waiting for TempScan"
             ConnectStatusA.Left = 50
-            SerialPortTxA = "ZZZZZZZZZZZZZZZZZZZZZZZZZZZZZZCONNECTK" & ee
+            SerialPortTxA = "ZZZZZZZZZZZZZZZZZZZZZZZZZZZZZZCONNECTK" & EndOfTransmission
             SPA.Write(SerialPortTxA, 0, SerialPortTxA.Length)
             ' Enabling the timer and clearing the counter both run on the UI thread, so no tick
             ' can see the old count.
@@ -277,7 +277,7 @@ Partial Public Class FRMConnect
                 DisConnectTempScanA.PerformClick()
             Else
                 FRMmdi.TextInA.Text = ""
-                SerialPortTxA = "ZZZZZZZZZZZZZZZZZZZZZZZZZZZZZZCONNECTK" + Chr(4)
+                SerialPortTxA = "ZZZZZZZZZZZZZZZZZZZZZZZZZZZZZZCONNECTK" + EndOfTransmission
                 SPA.Write(SerialPortTxA, 0, SerialPortTxA.Length)
                 SerialConnectTOutA = SerialConnectTOutA + 1
                 ' Every wait after a resend is 3000 ms.

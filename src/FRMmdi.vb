@@ -143,12 +143,12 @@ Public Class FRMmdi
     End Function
 
     ''' <summary>
-    ''' Reads what port A has received once it ends in Chr(4). A CONNECTED answer
+    ''' Reads what port A has received once it ends in EndOfTransmission. A CONNECTED answer
     ''' (CONNECTED,ID,version,resets,time and date) shows the TempScan as connected.
     ''' </summary>
     Public Sub SearchTextA()
-        If Not TextInA.Text.EndsWith(Chr(4)) Then Exit Sub
-        Dim Answer As String = TextInA.Text.TrimEnd(Chr(4))
+        If Not TextInA.Text.EndsWith(EndOfTransmission) Then Exit Sub
+        Dim Answer As String = TextInA.Text.TrimEnd(EndOfTransmission)
         Dim Start As Integer = Answer.IndexOf("CONNECTED,")
         If Start >= 0 Then
             Dim Fields As String() = Answer.Substring(Start).Split(","c)

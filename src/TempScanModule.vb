@@ -31,10 +31,10 @@ Module TempScanModule
     Public MachineID01, MachineID02, MachineID03, MachineID04 As Integer
     Public ActivationCode As String
 
-    ' The link to the TempScan: each command ends in ee.
+    ' The link to the TempScan: each command ends in EndOfTransmission.
     Public speed As Integer
     Public SerialPortTxA As String
-    Public ee As String = Chr(4)
+    Public EndOfTransmission As String = Chr(4)
     Public SerialConnectTOutA As Integer
     Public AutoDisconnectA As Boolean
     Public TempScanConA As Boolean
