@@ -75,54 +75,54 @@ Partial Public Class FRMConnect
                     Next
                 End If
                 'Copy the tempscan access database to the new name
-                Dim CopyCommand As String
+                Dim SourceFile As String
 
                 ' All files are copied before the row is added. If any copy throws, the catch
                 ' reports it and no row is saved, but files already copied stay on disk.
-                CopyCommand = CurDir() & "\ts.accdb"
-                Dim NewDatabase As String = CurDir() & "\t-" + TextTempScanIDA.Text & ".accdb"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\ts.accdb"
+                Dim NewFile As String = CurDir() & "\t-" + TextTempScanIDA.Text & ".accdb"
+                FileCopy(SourceFile, NewFile)
                 '*****************************************
                 'Now copy the slf histories
-                CopyCommand = CurDir() & "\s0" + ".slf"                                '0
-                NewDatabase = CurDir() & "\s0-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s0" + ".slf"                                '0
+                NewFile = CurDir() & "\s0-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
 
-                CopyCommand = CurDir() & "\s1" + ".slf"                                '1
-                NewDatabase = CurDir() & "\s1-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s1" + ".slf"                                '1
+                NewFile = CurDir() & "\s1-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
 
-                CopyCommand = CurDir() & "\s2" + ".slf"                                '2
-                NewDatabase = CurDir() & "\s2-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s2" + ".slf"                                '2
+                NewFile = CurDir() & "\s2-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
 
-                CopyCommand = CurDir() & "\s3" + ".slf"                                '3
-                NewDatabase = CurDir() & "\s3-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s3" + ".slf"                                '3
+                NewFile = CurDir() & "\s3-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
 
-                CopyCommand = CurDir() & "\s4" + ".slf"                                '4
-                NewDatabase = CurDir() & "\s4-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s4" + ".slf"                                '4
+                NewFile = CurDir() & "\s4-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
 
-                CopyCommand = CurDir() & "\s5" + ".slf"                                '5
-                NewDatabase = CurDir() & "\s5-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s5" + ".slf"                                '5
+                NewFile = CurDir() & "\s5-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
 
-                CopyCommand = CurDir() & "\s6" + ".slf"                                '6
-                NewDatabase = CurDir() & "\s6-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s6" + ".slf"                                '6
+                NewFile = CurDir() & "\s6-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
 
-                CopyCommand = CurDir() & "\s7" + ".slf"                                '7
-                NewDatabase = CurDir() & "\s7-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s7" + ".slf"                                '7
+                NewFile = CurDir() & "\s7-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
 
-                CopyCommand = CurDir() & "\s8" + ".slf"                                '8
-                NewDatabase = CurDir() & "\s8-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s8" + ".slf"                                '8
+                NewFile = CurDir() & "\s8-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
 
-                CopyCommand = CurDir() & "\s9" + ".slf"                                '9
-                NewDatabase = CurDir() & "\s9-" + TextTempScanIDA.Text + ".slf"
-                FileCopy(CopyCommand, NewDatabase)
+                SourceFile = CurDir() & "\s9" + ".slf"                                '9
+                NewFile = CurDir() & "\s9-" + TextTempScanIDA.Text + ".slf"
+                FileCopy(SourceFile, NewFile)
                 '******************************************
                 'Do the new row
                 MyRow = DsTempScanNamesA.Tables("TempScanNames").NewRow()
@@ -190,11 +190,11 @@ Partial Public Class FRMConnect
     End Sub
 
     Private Sub CheckOnErrorA_CheckedChanged(sender As Object, e As EventArgs) Handles CheckOnErrorA.CheckedChanged
-        Dim Test As Integer = Convert.ToInt16(CheckOnErrorA.CheckState)
-        DsGenInfoA.Tables("GenInfo").Rows(2).Item(2) = Test
+        Dim State As Integer = Convert.ToInt16(CheckOnErrorA.CheckState)
+        DsGenInfoA.Tables("GenInfo").Rows(2).Item(2) = State
         DaGenInfoA.Update(DsGenInfoA, "GenInfo")
         ' Any nonzero state, indeterminate included, turns AutoDisconnectA on.
-        AutoDisconnectA = Convert.ToBoolean(Test)
+        AutoDisconnectA = Convert.ToBoolean(State)
     End Sub
 
     ''' <summary>
@@ -380,14 +380,14 @@ Partial Public Class FRMConnect
         Try
             Dim currentDBFilePath As String = CurDir() & CurrentTempScanA
             Dim newDBFilePath As String = CurDir() & "\newdb.accdb"
-            Dim test As New Microsoft.Office.Interop.Access.Dao.DBEngine
+            Dim Engine As New Microsoft.Office.Interop.Access.Dao.DBEngine
             If File.Exists(newDBFilePath) Then
                 Kill(newDBFilePath)
             End If
             ' CompactDatabase writes to a separate file, so the result goes to newdb.accdb first
             ' and is then copied over the original; any leftover newdb.accdb is removed beforehand
             ' so the destination does not already exist.
-            test.CompactDatabase(currentDBFilePath, newDBFilePath)
+            Engine.CompactDatabase(currentDBFilePath, newDBFilePath)
             Kill(currentDBFilePath)
             FileCopy(newDBFilePath, currentDBFilePath)
             Kill(newDBFilePath)
