@@ -157,18 +157,17 @@ Partial Public Class FRMConnect
         Try
             ' At least one unit must stay in the list, so deleting the last one is refused.
             If MaxRowsTempScanNamesA = 1 Then
-                Dim Result As DialogResult
-                Result = XtraMessageBox.Show("There is only one TempScan left. " & vbCrLf & "There must be at least one TempScan in the database." & vbCrLf & "Add a TempScan then delete the required TempScan from the data base.", "Can not delete", MessageBoxButtons.OK)
+                XtraMessageBox.Show("There is only one TempScan left. " & vbCrLf & "There must be at least one TempScan in the database." & vbCrLf & "Add a TempScan then delete the required TempScan from the data base.", "Can not delete", MessageBoxButtons.OK)
                 Exit Sub
             End If
-            Dim Result1 As DialogResult
-            Result1 = XtraMessageBox.Show("Are you sure, this will delete the currently selected" & vbCrLf & "TempScan from the data base and all history etc.", "Confirmation", MessageBoxButtons.YesNo)
-            If Result1 = DialogResult.Yes Then
+            Dim Result As DialogResult
+            Result = XtraMessageBox.Show("Are you sure, this will delete the currently selected" & vbCrLf & "TempScan from the data base and all history etc.", "Confirmation", MessageBoxButtons.YesNo)
+            If Result = DialogResult.Yes Then
                 ' The unit's database and history files are found from the ID of the focused row.
                 ' Missing files are skipped, so a partly removed unit can still be deleted.
-                If My.Computer.FileSystem.FileExists(Convert.ToString(CurDir() & "\t-" & DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(1) & ".accdb")) Then Kill(Convert.ToString(CurDir() & "\t-" & DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(1) & ".accdb")) 'Kill the temp scan database file
+                If My.Computer.FileSystem.FileExists(CurDir() & "\t-" & DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(1) & ".accdb") Then Kill(CurDir() & "\t-" & DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(1) & ".accdb") 'Kill the temp scan database file
                 For IDNC = 0 To 9
-                    If My.Computer.FileSystem.FileExists(Convert.ToString(CurDir() & "\s" & IDNC & "-" & DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(1) & ".slf")) Then Kill(Convert.ToString(CurDir() & "\s" & IDNC & "-" & DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(1) & ".slf"))
+                    If My.Computer.FileSystem.FileExists(CurDir() & "\s" & IDNC & "-" & DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(1) & ".slf") Then Kill(CurDir() & "\s" & IDNC & "-" & DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Item(1) & ".slf")
                 Next
                 'Kill the slf history files
                 DsTempScanNamesA.Tables("TempScanNames").Rows(TempscanDoing).Delete()
@@ -184,8 +183,7 @@ Partial Public Class FRMConnect
     Private Sub CheckAutoConnectA_CheckedChanged(sender As Object, e As EventArgs) Handles CheckAutoConnectA.CheckedChanged
         ' CheckState becomes 0 for unchecked, 1 for checked and 2 for indeterminate before it is
         ' stored.
-        Dim Test As Integer = Convert.ToInt16(CheckAutoConnectA.CheckState)
-        DsGenInfoA.Tables("GenInfo").Rows(0).Item(7) = Test
+        DsGenInfoA.Tables("GenInfo").Rows(0).Item(7) = Convert.ToInt16(CheckAutoConnectA.CheckState)
         DaGenInfoA.Update(DsGenInfoA, "GenInfo")
     End Sub
 
@@ -270,8 +268,7 @@ Partial Public Class FRMConnect
             ' The counter starts at 0 and rises by one per resend, so the command is resent four
             ' times and the fifth timeout gives up.
             If SerialConnectTOutA > 3 Then
-                Dim Result As DialogResult
-                Result = XtraMessageBox.Show("The TempScan failed to connect." & vbCrLf & "Check all cables and connections and port number etc.", "No TempScan", MessageBoxButtons.OK)
+                XtraMessageBox.Show("The TempScan failed to connect." & vbCrLf & "Check all cables and connections and port number etc.", "No TempScan", MessageBoxButtons.OK)
                 ' Giving up goes through the disconnect handler so the port and display are reset
                 ' the same way as a manual disconnect.
                 DisConnectTempScanA.PerformClick()
